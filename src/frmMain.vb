@@ -4,7 +4,7 @@ Public Class frmMain
         CD.Title = "Load a File"
         CD.Multiselect = False
         CD.InitialDirectory = "c:\"
-        CD.ShowDialog()
+        If CD.ShowDialog() <> DialogResult.OK Then Exit Sub
         lblFile.Text = CD.FileName
         btnTransform.Enabled = True
     End Sub

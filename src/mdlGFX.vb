@@ -5,12 +5,15 @@ Module mdlGFX
     Dim img As New Drawing.Bitmap(100, 100)
 
     Function transform(ByVal file As String, ByVal iChar As String) As String
+        frmMain.txtOutPut.Text = ""
         WriteText("<body bgcolor='#000000'>")
         Dim bmp As New Drawing.Bitmap(file)
         Dim g As Drawing.Graphics
         g = Drawing.Graphics.FromImage(img)
         Dim oldColor As String = Nothing
         g.DrawImage(bmp, 0, 0, 100, 100)
+        g.Dispose()
+        bmp.Dispose()
         drawy = 0
         For i As Integer = 0 To 23
             Drawx = 0

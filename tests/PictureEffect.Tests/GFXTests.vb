@@ -13,7 +13,6 @@ Public Class GFXTests
 
     <Fact>
     Public Sub TransformWritesRowsOfTheCharacterInThePictureColours()
-        PictureEffect.My.MyProject.Forms.frmMain.txtOutPut.Text = ""
         Dim page As String = mdlGFX.transform(MakePicture(), "@")
 
         Assert.StartsWith("<body bgcolor='#000000'>", page)
@@ -25,6 +24,26 @@ Public Class GFXTests
             Assert.StartsWith("</font><font color='#0A00C8'>" & New String("@"c, 24) & "</font><font color='#FF0000'>" & New String("@"c, 25), row)
         Next
         Assert.EndsWith("</font>", page)
+
+        ' A second transform makes a page of its own, not one appended to the first.
+        Assert.DoesNotContain("@", mdlGFX.transform(MakePicture(), "#"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelledLoadLeavesTransformOff()
+        Dim form As New frmMain()
+        form.Show()
+        ' Closes the open-file dialog as its Cancel button does.
+        Dim closer As New Timer With {.Interval = 500, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    Application.OpenForms.Cast(Of Form)().Last().Close()
+                                End Sub
+
+        form.btnLoad.PerformClick()
+
+        Assert.False(form.btnTransform.Enabled)
+        Assert.Equal("", form.lblFile.Text)
     End Sub
 
     <Fact>
