@@ -25,7 +25,7 @@ Module mdlGFX
                     WriteText(iChar)
                 Else
                     oldColor = convertToHex(Drawx, drawy)
-                    WriteText(("</font><font color='" & oldColor & "'>" & iChar))
+                    WriteText("</font><font color='" & oldColor & "'>" & iChar)
                 End If
             Next x
         Next i
@@ -34,7 +34,7 @@ Module mdlGFX
     End Function
 
     Private Sub WriteText(ByVal iText As String)
-        frmMain.txtOutPut.Text = (frmMain.txtOutPut.Text & iText)
+        frmMain.txtOutPut.Text = frmMain.txtOutPut.Text & iText
     End Sub
 
     Sub cleanUP()
